@@ -55,3 +55,16 @@ Namespace My
         End Property
     End Class
 End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.Matching_Game.My.MySettings
+            Get
+                Return Global.Matching_Game.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
