@@ -16,6 +16,8 @@ Public Class Form1
             card.Text = icons(index)
             icons.RemoveAt(index)
             AddHandler card.Click, AddressOf Card_Click
+            ' A quick click on a second card comes as a DoubleClick under Mono.
+            AddHandler card.DoubleClick, AddressOf Card_Click
             TableLayoutPanel1.Controls.Add(card)
             ' A card is face down while its icon has the colour of its background, the grid's.
             card.ForeColor = card.BackColor

@@ -26,7 +26,8 @@ Public Class GameTests
         Dim other As Label = rest.First(Function(card) card.Text <> rest(0).Text)
         Dim third As Label = rest.First(Function(card) card IsNot rest(0) AndAlso card IsNot other)
         Click(first)
-        Click(cards.Last(Function(card) card.Text = first.Text))
+        ' A quick second click, as Mono sends it.
+        Click(cards.Last(Function(card) card.Text = first.Text), "OnDoubleClick")
         Click(first)
         Click(rest(0))
         Click(other)

@@ -6,9 +6,9 @@ Imports System.Reflection
 
 Module Ui
 
-    ' Raises a control's Click event, as a mouse click on it does.
-    Sub Click(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {EventArgs.Empty})
+    ' Raises a control's Click event, as a mouse click on it does, or another event that its method names.
+    Sub Click(ByVal control As Control, Optional ByVal method As String = "OnClick")
+        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {EventArgs.Empty})
     End Sub
 
     ' Runs the message loop, so that timers tick, until done() or the seconds are up.
