@@ -23,13 +23,13 @@ Public Class HighScoreTests
         Call New DataSet1TableAdapters.MatchingGameScoresTableAdapter().Insert(name.Substring(0, 19), time)
         highScores.Show()
         Assert.Equal("Congradulations! Your time was " & time & " seconds!", highScores.Label2.Text)
-        Dim scores As List(Of Integer) = GridRows(highScores).Select(Function(row) row.Item2).ToList()
-        Assert.Equal(scores.OrderBy(Function(score) score), scores)
-        Assert.Contains(Tuple.Create(name.Substring(0, 19), time), GridRows(highScores))
+        Dim rows As List(Of Tuple(Of String, Integer)) = GridRows(highScores)
+        Assert.Equal(rows.Select(Function(row) row.Item2).OrderBy(Function(score) score), rows.Select(Function(row) row.Item2))
+        Assert.Contains(Tuple.Create(name.Substring(0, 19), time), rows)
     End Sub
 
     <Fact>
-    Public Sub PostingStoresTheCutNameWithTheTimeAndShowsItOnce()
+    Public Sub PostingStoresTheCutNameWithTheTimeShowsItAndTurnsSubmitOff()
         highScores.Show()
         highScores.TextBox1.Text = name
         highScores.SubmitButton.PerformClick()
