@@ -5,7 +5,7 @@ Public Class Form2
         Label2.Text = "Congradulations! Your time was " & Form1.Label2.Text & " seconds!"
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton.Click
+    Private Sub SubmitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton.Click
         If (TextBox1.Text = "") Then
             MsgBox("You must enter in a name before posting your score.")
             Return
@@ -19,7 +19,7 @@ Public Class Form2
         SubmitButton.Enabled = False
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         End
     End Sub
 End Class
