@@ -12,7 +12,7 @@ Partial Public Class MatchingEntities
     ''' MatchingEntities as the default container.
     ''' </summary>
     Public Sub New()
-        MyBase.new("name=MatchingEntities", "MatchingEntities")
+        MyBase.New("name=MatchingEntities", "MatchingEntities")
         MyBase.ContextOptions.LazyLoadingEnabled = True
         OnContextCreated()
     End Sub
